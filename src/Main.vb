@@ -85,14 +85,16 @@ Public Class Main
         Dim i As Integer
         For i = 1 To 4
             ' The player panels are looked up by prefix plus index 1 to 16, four per channel A to
-            ' D. A missing control leaves panel as Nothing, and the next call throws.
+            ' D. A missing control leaves panel as Nothing, and that panel is skipped.
             Dim panel As Cartouche = Nothing: panel = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
+            If panel Is Nothing Then Continue For
             panel.DéfinirCarteSon(cartesonA)
             panel.volume = vol_A
             panel.definirvolume()
         Next
         For i = 5 To 8
             Dim panel As Cartouche = Nothing: panel = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
+            If panel Is Nothing Then Continue For
             panel.DéfinirCarteSon(cartesonB)
             panel.volume = vol_B
             panel.definirvolume()
@@ -100,6 +102,7 @@ Public Class Main
         Next
         For i = 9 To 12
             Dim panel As Cartouche = Nothing: panel = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
+            If panel Is Nothing Then Continue For
             panel.DéfinirCarteSon(cartesonC)
             panel.volume = vol_C
             panel.definirvolume()
@@ -107,6 +110,7 @@ Public Class Main
         Next
         For i = 13 To 16
             Dim panel As Cartouche = Nothing: panel = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
+            If panel Is Nothing Then Continue For
             panel.DéfinirCarteSon(cartesonD)
             panel.volume = vol_D
             panel.definirvolume()
