@@ -382,7 +382,7 @@ Namespace Un4seen.Bass.AddOn.Tags
             Dim fichier = Bass.Lire(handle)
             If fichier Is Nothing Then Return False
             Using t = TagLib.File.Create(fichier)
-                info.artist = If(t.Tag.FirstPerformer, "")
+                info.artist = If(If(t.Tag.FirstPerformer, t.Tag.FirstAlbumArtist), "")
                 info.title = If(t.Tag.Title, "")
                 info.comment = If(t.Tag.Comment, "")
                 info.album = If(t.Tag.Album, "")

@@ -3,6 +3,9 @@ Public Class MainTests
     <Fact>
     Sub Le_demarrage_s_arrete_a_la_licence_refusee()
         Executer(Sub()
+                     ' A new main window, as at the program's start.
+                     Formes.Main.Dispose()
+                     Formes.Player.Hide()
                      Formes.Main.Show()
                      Attendre(300)
                      Dim m = Formes.Main

@@ -97,7 +97,7 @@ Module Ui
             End Using
         End If
         Using w As New BinaryWriter(File.Create(chemin))
-            w.Write("RIFF".ToCharArray()) : w.Write(36 + donnees + If(info.Length > 0, 8 + info.Length, 0))
+            w.Write("RIFF".ToCharArray()) : w.Write(CInt(36 + donnees + If(info.Length > 0, 8 + info.Length, 0)))
             w.Write("WAVEfmt ".ToCharArray()) : w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1))
             w.Write(8000) : w.Write(16000) : w.Write(CShort(2)) : w.Write(CShort(16))
             If info.Length > 0 Then w.Write("LIST".ToCharArray()) : w.Write(CInt(info.Length)) : w.Write(info.ToArray())
