@@ -69,7 +69,7 @@ Namespace SlimDX.DirectInput
 
         Private Sub Lire()
             Try
-                flux = New FileStream(chemin, FileMode.Open, FileAccess.Read)
+                flux = New FileStream(chemin, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
                 Dim evenement(7) As Byte
                 Do While flux.Read(evenement, 0, 8) = 8
                     ' Bytes 4-5 hold the value, byte 6 the type (1: button, 0x80: initial state), byte 7 the number.
