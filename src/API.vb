@@ -38,7 +38,7 @@ Public Class API
         Try
             Dim request As WebRequest
             request =
-                WebRequest.Create("http://www.telemetry.example/api/api2.php" & data)
+                WebRequest.Create("http://www.telemetry.example/api/api2.php")
 
             request.Method = "POST"
 
