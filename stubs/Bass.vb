@@ -206,133 +206,105 @@ Namespace Un4seen.Bass
             End SyncLock
         End Function
 
-        Public Shared Function BASS_ChannelPlay(ByVal handle As Integer, ByVal restart As Boolean) As Boolean
+        ' Runs an action on a stream under the lock; a handle that is no stream gives the default.
+        Private Shared Function Sur(Of T)(ByVal handle As Integer, ByVal defaut As T, ByVal action As Func(Of Flux, T)) As T
             SyncLock Verrou
                 Dim f = Trouver(handle)
-                If f Is Nothing Then Return False
-                If restart OrElse f.Position >= f.Longueur Then f.Position = 0
-                f.Etat = BASSActive.BASS_ACTIVE_PLAYING
-                Return True
+                Return If(f Is Nothing, defaut, action(f))
             End SyncLock
+        End Function
+
+        Public Shared Function BASS_ChannelPlay(ByVal handle As Integer, ByVal restart As Boolean) As Boolean
+            Return Sur(handle, False, Function(f)
+                                          If restart OrElse f.Position >= f.Longueur Then f.Position = 0
+                                          f.Etat = BASSActive.BASS_ACTIVE_PLAYING
+                                          Return True
+                                      End Function)
         End Function
 
         Public Shared Function BASS_ChannelPause(ByVal handle As Integer) As Boolean
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                If f Is Nothing OrElse f.Etat <> BASSActive.BASS_ACTIVE_PLAYING Then Return False
-                f.Etat = BASSActive.BASS_ACTIVE_PAUSED
-                Return True
-            End SyncLock
+            Return Sur(handle, False, Function(f)
+                                          If f.Etat <> BASSActive.BASS_ACTIVE_PLAYING Then Return False
+                                          f.Etat = BASSActive.BASS_ACTIVE_PAUSED
+                                          Return True
+                                      End Function)
         End Function
 
         Public Shared Function BASS_ChannelStop(ByVal handle As Integer) As Boolean
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                If f Is Nothing Then Return False
-                f.Etat = BASSActive.BASS_ACTIVE_STOPPED
-                f.Glisse = False
-                Return True
-            End SyncLock
+            Return Sur(handle, False, Function(f)
+                                          f.Etat = BASSActive.BASS_ACTIVE_STOPPED
+                                          f.Glisse = False
+                                          Return True
+                                      End Function)
         End Function
 
         Public Shared Function BASS_ChannelIsActive(ByVal handle As Integer) As BASSActive
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                Return If(f Is Nothing, BASSActive.BASS_ACTIVE_STOPPED, f.Etat)
-            End SyncLock
+            Return Sur(handle, BASSActive.BASS_ACTIVE_STOPPED, Function(f) f.Etat)
         End Function
 
         Public Shared Function BASS_ChannelIsSliding(ByVal handle As Integer, ByVal attrib As BASSAttribute) As Boolean
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                Return f IsNot Nothing AndAlso f.Glisse
-            End SyncLock
+            Return Sur(handle, False, Function(f) f.Glisse)
         End Function
 
         Public Shared Function BASS_ChannelSlideAttribute(ByVal handle As Integer, ByVal attrib As BASSAttribute, ByVal value As Single, ByVal time As Integer) As Boolean
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                If f Is Nothing Then Return False
-                f.GlisseDepart = f.Volume
-                f.GlisseCible = value
-                f.GlisseDebut = Horloge.ElapsedMilliseconds
-                f.GlisseDuree = time
-                f.Glisse = True
-                Return True
-            End SyncLock
+            Return Sur(handle, False, Function(f)
+                                          f.GlisseDepart = f.Volume
+                                          f.GlisseCible = value
+                                          f.GlisseDebut = Horloge.ElapsedMilliseconds
+                                          f.GlisseDuree = time
+                                          f.Glisse = True
+                                          Return True
+                                      End Function)
         End Function
 
         Public Shared Function BASS_ChannelSetAttribute(ByVal handle As Integer, ByVal attrib As BASSAttribute, ByVal value As Single) As Boolean
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                If f Is Nothing Then Return False
-                f.Glisse = False
-                f.Volume = value
-                Return True
-            End SyncLock
+            Return Sur(handle, False, Function(f)
+                                          f.Glisse = False
+                                          f.Volume = value
+                                          Return True
+                                      End Function)
         End Function
 
         Public Shared Function BASS_ChannelGetLength(ByVal handle As Integer) As Long
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                Return If(f Is Nothing, -1, f.Longueur)
-            End SyncLock
+            Return Sur(handle, -1L, Function(f) f.Longueur)
         End Function
 
         Public Shared Function BASS_ChannelGetPosition(ByVal handle As Integer) As Long
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                Return If(f Is Nothing, -1, CLng(Math.Floor(f.Position)))
-            End SyncLock
+            Return Sur(handle, -1L, Function(f) CLng(Math.Floor(f.Position)))
         End Function
 
         Public Shared Function BASS_ChannelSetPosition(ByVal handle As Integer, ByVal seconds As Double) As Boolean
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                If f Is Nothing Then Return False
-                f.Position = Math.Max(0, Math.Min(f.Longueur, seconds * f.OctetsParSeconde))
-                Return True
-            End SyncLock
+            Return Sur(handle, False, Function(f)
+                                          f.Position = Math.Max(0, Math.Min(f.Longueur, seconds * f.OctetsParSeconde))
+                                          Return True
+                                      End Function)
         End Function
 
         Public Shared Function BASS_ChannelBytes2Seconds(ByVal handle As Integer, ByVal pos As Long) As Double
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                Return If(f Is Nothing OrElse f.OctetsParSeconde = 0, -1, pos / f.OctetsParSeconde)
-            End SyncLock
+            Return Sur(handle, -1.0, Function(f) If(f.OctetsParSeconde = 0, -1, pos / f.OctetsParSeconde))
         End Function
 
         Public Shared Function BASS_ChannelSeconds2Bytes(ByVal handle As Integer, ByVal pos As Double) As Long
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                Return If(f Is Nothing, -1, CLng(pos * f.OctetsParSeconde))
-            End SyncLock
+            Return Sur(handle, -1L, Function(f) CLng(pos * f.OctetsParSeconde))
         End Function
 
         Public Shared Function BASS_ChannelFlags(ByVal handle As Integer, ByVal flags As BASSFlag, ByVal mask As BASSFlag) As BASSFlag
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                If f Is Nothing Then Return CType(-1, BASSFlag)
-                f.Drapeaux = (f.Drapeaux And Not mask) Or (flags And mask)
-                Return f.Drapeaux
-            End SyncLock
+            Return Sur(handle, CType(-1, BASSFlag), Function(f)
+                                                         f.Drapeaux = (f.Drapeaux And Not mask) Or (flags And mask)
+                                                         Return f.Drapeaux
+                                                     End Function)
         End Function
 
         Public Shared Function BASS_ChannelSetSync(ByVal handle As Integer, ByVal type As BASSSync, ByVal param As Long, ByVal proc As SYNCPROC, ByVal user As IntPtr) As Integer
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                If f Is Nothing Then Return 0
-                Prochain += 1
-                f.Synchros.Add(New Synchro With {.Position = param, .Proc = proc, .User = user, .Handle = Prochain})
-                Return Prochain
-            End SyncLock
+            Return Sur(handle, 0, Function(f)
+                                      Prochain += 1
+                                      f.Synchros.Add(New Synchro With {.Position = param, .Proc = proc, .User = user, .Handle = Prochain})
+                                      Return Prochain
+                                  End Function)
         End Function
 
         Friend Shared Function Lire(ByVal handle As Integer) As String
-            SyncLock Verrou
-                Dim f = Trouver(handle)
-                Return If(f Is Nothing, Nothing, f.Fichier)
-            End SyncLock
+            Return Sur(handle, Nothing, Function(f) f.Fichier)
         End Function
     End Class
 

@@ -42,6 +42,10 @@ Public Class MainTests
                      Assert.Equal("Matin", Reglages.voie_a)
                      Assert.Equal(9000, Reglages.ServerPort)
                      Assert.Equal("/tmp", Reglages.dossierdefaut)
+                     ' A new start reads them back.
+                     Demarrer()
+                     Assert.Equal(2345, Formes.Main.fade)
+                     Assert.Equal("Matin", Formes.Main.Voie_A)
                  End Sub)
     End Sub
 
