@@ -167,15 +167,9 @@ Namespace Un4seen.Bass
             Return 0
         End Function
 
+        ' Every plugin of a folder would load through BASS_PluginLoad, which takes none: the set is empty.
         Public Shared Function BASS_PluginLoadDirectory(ByVal dossier As String) As Dictionary(Of Integer, String)
-            Dim plugins As New Dictionary(Of Integer, String)
-            If Directory.Exists(dossier) Then
-                For Each fichier In Directory.GetFiles(dossier, "bass*.dll")
-                    Dim h = BASS_PluginLoad(fichier)
-                    If h <> 0 Then plugins.Add(h, fichier)
-                Next
-            End If
-            Return plugins
+            Return New Dictionary(Of Integer, String)
         End Function
 
         Public Shared Function BASS_StreamCreateFile(ByVal fichier As String, ByVal offset As Long, ByVal length As Long, ByVal flags As BASSFlag) As Integer
