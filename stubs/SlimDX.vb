@@ -83,9 +83,15 @@ Namespace SlimDX.DirectInput
             End Try
         End Sub
 
+        ' The reader thread may be inside Read on the device, or may have let it go already: the
+        ' device is released all the same, once, and without an error.
         Public Sub Unacquire()
-            If flux IsNot Nothing Then flux.Dispose()
+            Dim ouvert = Interlocked.Exchange(flux, Nothing)
             lecteur = Nothing
+            Try
+                If ouvert IsNot Nothing Then ouvert.Dispose()
+            Catch ex As Exception
+            End Try
         End Sub
 
         Public Sub Poll()

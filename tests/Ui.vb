@@ -65,11 +65,13 @@ Module Ui
         Loop
     End Sub
 
-    ''' <summary>Starts the program's main window, as the program does, once.</summary>
+    ''' <summary>Starts the program's main window, as the program does, once. The messages of its
+    ''' start are not counted.</summary>
     Sub Demarrer()
         If Not Pelrivio.My.MyProject.Forms.Main.Visible Then
             Pelrivio.My.MyProject.Forms.Main.Show()
             Attendre(300)
+            Messages.Clear()
         End If
     End Sub
 
