@@ -28,10 +28,9 @@ Public Class Cartouche
         ' Runs on the BASS callback thread. It is skipped while a fade is in progress, so a manual
         ' fading stop does not chain a second time.
         If (enchainementauto = 1 And Not audio.Enfade(stream)) Then
-            ' timer_Tick reads this flag and calls enchainer on the UI thread.
+            ' timer_Tick reads this flag, calls enchainer and fades this cart out on the UI thread,
+            ' where Player and Main are the forms on screen.
             enchainenow = 1
-
-            Stopper()
         End If
     End Sub
 
@@ -314,6 +313,7 @@ Public Class Cartouche
         If enchainenow = 1 Then
 
             enchainer()
+            audio.StopperouFade(stream, Main.fade, 0)
             enchainenow = 0
         End If
         If audio.Enlecture(stream) Or audio.Enpause(stream) Then
