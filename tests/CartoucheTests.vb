@@ -174,7 +174,7 @@ Public Class CartoucheTests
                      Dim cart = Cartouche(6)
                      Charger(cart, EcrireWav(Path.Combine(Dossier(), "Artiste - Titre.wav"), 1))
                      Dim flux = cart.stream
-                     CType(Trouver(cart, "btn_del"), Button).PerformClick()
+                     Bouton(cart, "btn_del").PerformClick()
                      Assert.Equal("", Trouver(cart, "lbl_artiste").Text)
                      Assert.Equal("", cart.url_var)
                      Assert.Equal(-1, Bass.BASS_ChannelGetLength(flux))
