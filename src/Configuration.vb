@@ -70,8 +70,10 @@ Public Class Configuration
 
             Case Else
                 ' An empty box leaves Main.fade at its last value, so clearing the field does not
-                ' reset the fade.
-                Main.fade = Integer.Parse(fadebox.Text)
+                ' reset the fade. So does pasted text that is not a number, or one too long for
+                ' an Integer.
+                Dim valeur As Integer
+                If Integer.TryParse(fadebox.Text, valeur) Then Main.fade = valeur
         End Select
     End Sub
 
@@ -120,7 +122,11 @@ Public Class Configuration
     Private Sub btn_log_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_log.Click
         ' This opens logs.html under AppDataFolder, while Button4 opens log.html relative to the
         ' working directory.
-        Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(Main.AppDataFolder + "\" + "logs.html")
+        Try
+            Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(Main.AppDataFolder + "\" + "logs.html")
+        Catch ex As Exception
+            MsgBox(MLString.ml_string(236, "Votre systeme ne peut pas lancer le lecture d'une page HTML. Veuillez assigner une application par defaut a lecture de page .html "))
+        End Try
     End Sub
 
     Private Sub btn_dellogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_dellogo.Click

@@ -18,6 +18,8 @@ Public Class ReglagesTests
                      Assert.False(chiffre.Handled)
                      config.fadebox.Text = "2500"
                      Assert.Equal(2500, Formes.Main.fade)
+                     config.fadebox.Text = "99999999999"
+                     Assert.Equal(2500, Formes.Main.fade)
                  End Sub)
     End Sub
 
@@ -83,6 +85,9 @@ Public Class ReglagesTests
                      config.Button4.PerformClick()
                      Attendre(300, Function() Messages.Count > 0)
                      Assert.Single(Messages)
+                     config.btn_log.PerformClick()
+                     Attendre(300, Function() Messages.Count > 1)
+                     Assert.Equal(2, Messages.Count)
                  End Sub)
     End Sub
 
