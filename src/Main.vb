@@ -158,11 +158,6 @@ Public Class Main
         ' other windows read it as a public field.
         Filtres = audio.Filtresetextentionssupportees(audio.ChargementRepertoirePlugin(Application.StartupPath & StringDecryptor.ReadString(952)))
 
-        Verification_dossier_par_defaut()
-        ' The panels take the values the fields hold at this point. READ_config runs later and
-        ' does not reapply them.
-        Volumes_par_defaut()
-
         ' After a version change, Upgrade pulls the previous version's user settings forward. This
         ' must run before READ_config, or the upgraded values would not be the ones read.
         If freqqversion <> My.Settings.freqqversion Then
@@ -173,6 +168,10 @@ Public Class Main
         End If
 
         READ_config()
+
+        ' The stored folder is checked, and the panels take the stored volumes and sound cards.
+        Verification_dossier_par_defaut()
+        Volumes_par_defaut()
 
         timer_global.Start()
         ' After setExpired both flags are False, so the player is not shown, and its button stays
@@ -375,8 +374,8 @@ Public Class Main
         cartesonRecord = My.Settings.cartesonRecord
         fade = My.Settings.fade
         supprimerchargement = My.Settings.supprimerchargement
-        ' An empty stored folder keeps the current default. A stored folder is not checked for
-        ' existence here.
+        ' An empty stored folder keeps the current default. Main_Load checks the folder
+        ' afterwards.
         If My.Settings.dossierdefaut <> "" Then dossierdefaut = My.Settings.dossierdefaut
         modefonctionnement = My.Settings.modefonctionnement
         Language = My.Settings.Language

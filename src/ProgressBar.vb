@@ -80,12 +80,12 @@ Public Class ProgressBar
             Return mMax
         End Get
         Set(ByVal Value As Integer)
-            ' Max is pushed above Min when set below it, e.g. Min 50 with Max set to 20 gives Max
-            ' 51.
+            ' Max is pushed above Min when set to it or below it, e.g. Min 50 with Max set to 20
+            ' gives Max 51.
             mMax = Value
-            ' Si la valeur minimale est supérieure
+            ' Si la valeur minimale est supérieure ou égale
             ' à la valeur maximale définir max = min + 1
-            If mMin > mMax Then
+            If mMin >= mMax Then
                 mMax = mMin + 1
             End If
             Dessine(CreateGraphics)
@@ -97,11 +97,11 @@ Public Class ProgressBar
             Return mMin
         End Get
         Set(ByVal Value As Integer)
-            ' Min set above Max becomes Max - 1, e.g. Max 100 with Min set to 150 gives 99.
+            ' Min set to Max or above becomes Max - 1, e.g. Max 100 with Min set to 150 gives 99.
             mMin = Value
-            ' Si la valeur minimale est supérieure
+            ' Si la valeur minimale est supérieure ou égale
             ' à la valeur maximale définir min = max - 1
-            If mMin > mMax Then
+            If mMin >= mMax Then
                 mMin = mMax - 1
             End If
 

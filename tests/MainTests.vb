@@ -27,7 +27,8 @@ Public Class MainTests
                      m.fade = 2345
                      m.Voie_A = "Matin"
                      m.ServerPort = 9000
-                     m.dossierdefaut = "/tmp"
+                     Dim absent = Path.Combine(Dossier(), "absent")
+                     m.dossierdefaut = absent
                      Reponse = DialogResult.No
                      m.Close()
                      Attendre(200)
@@ -41,11 +42,13 @@ Public Class MainTests
                      Assert.Equal(2345, Reglages.fade)
                      Assert.Equal("Matin", Reglages.voie_a)
                      Assert.Equal(9000, Reglages.ServerPort)
-                     Assert.Equal("/tmp", Reglages.dossierdefaut)
+                     Assert.Equal(absent, Reglages.dossierdefaut)
                      ' A new start reads them back.
                      Demarrer()
                      Assert.Equal(2345, Formes.Main.fade)
                      Assert.Equal("Matin", Formes.Main.Voie_A)
+                     ' A stored folder that is gone falls back to My Music.
+                     Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.MyMusic), Formes.Main.dossierdefaut)
                  End Sub)
     End Sub
 
@@ -80,6 +83,9 @@ Public Class MainTests
                      barre.Min = 150
                      Assert.Equal(99, barre.Min)
                      barre.Min = 0
+                     barre.Max = 0
+                     Assert.Equal(1, barre.Max)
+                     barre.Max = 100
                      barre.Pas = 250
                      Assert.Equal(100, barre.Pas)
                      barre.Pas = 5
