@@ -30,7 +30,9 @@ Public Class API
         ' at once and never waits for the reply.
         Dim apicall As New API()
         Dim apicallthread As New System.Threading.Thread(AddressOf apicall.PerfomCall)
-        apicall.data = "command=addlogging&user=" & Loginname & "&freqqversion=" & Version & "&timestamp=" & Maintenant & "&freqqstatus=" & freqqstatus & "&action=" & action & "&value=" & value
+        ' Each field is URL-encoded, so the form data is plain ASCII and its length in bytes is
+        ' data.Length.
+        apicall.data = "command=addlogging&user=" & WebUtility.UrlEncode(Loginname) & "&freqqversion=" & WebUtility.UrlEncode(Version) & "&timestamp=" & WebUtility.UrlEncode(Maintenant) & "&freqqstatus=" & WebUtility.UrlEncode(freqqstatus) & "&action=" & WebUtility.UrlEncode(action) & "&value=" & WebUtility.UrlEncode(value)
         apicallthread.Start()
     End Sub
     Public Sub PerfomCall()
@@ -55,6 +57,7 @@ Public Class API
             Dim responseStream As Stream = response.GetResponseStream()
             Dim reader As StreamReader = New StreamReader(responseStream, Encoding.ASCII)
             Dim serverText As String = reader.ReadToEnd()
+            response.Close()
         Catch ex As Exception
             ' Any network or server failure ends here, so the caller never learns whether the
             ' event was recorded.

@@ -9,7 +9,7 @@ Public Class Bass_Audio
     Public Sub New()
     End Sub
 #Region "Initilisation & param"
-    Public Sub Initialisation(Optional Soundcard As Integer = 1, Optional Frequency As Integer = 4410)
+    Public Sub Initialisation(Optional Soundcard As Integer = 1, Optional Frequency As Integer = 44100)
         Bass.BASS_Init(Soundcard, Frequency, BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero)
     End Sub
     Public Function InitBass() As Boolean

@@ -52,6 +52,8 @@ Public Class Hotkeys
         If combo_carts.SelectedItem.ToString = "Ctrl enfoncé" Then My.Settings.HK_SD = StoredKeyValue
 
         My.Settings.Save()
+        ' The current-key label shows the binding just saved.
+        combo_carts_SelectedIndexChanged(sender, e)
 
     End Sub
 

@@ -196,10 +196,14 @@ Public Property Disposition() As EDisposition
             Select Case mMode
                 ' Case 0 is EMode.Normal; any other mode draws the gradient.
                 Case 0 ' Normal 
-                    gr.FillRectangle(New SolidBrush(mFillColor), rect)
+                    Using pinceau As New SolidBrush(mFillColor)
+                        gr.FillRectangle(pinceau, rect)
+                    End Using
                 Case Else ' Dégradé 
                     ' Remplissage
-                    gr.FillRectangle(New LinearGradientBrush(rect, mCouleurDépart, mCouleurFin, mDégradé), rect)
+                    Using pinceau As New LinearGradientBrush(rect, mCouleurDépart, mCouleurFin, mDégradé)
+                        gr.FillRectangle(pinceau, rect)
+                    End Using
             End Select
         End If
         If VoirPourcentage = True Then
@@ -217,7 +221,10 @@ Public Property Disposition() As EDisposition
             ' centre le lieu de dessin 
             rect.Y = Height / 2 - size.Height / 2 - 1
             ' dessine le pourcentage
-            gr.DrawString(ps, Font, New SolidBrush(ForeColor), rect, SF)
+            Using pinceau As New SolidBrush(ForeColor)
+                gr.DrawString(ps, Font, pinceau, rect, SF)
+            End Using
+            SF.Dispose()
         End If
     End Sub
 #End Region

@@ -30,7 +30,7 @@ Public Class ApiTests
                              Assert.EndsWith("/api/api2.php HTTP/1.1", requete)
                              Dim champs = New String(corps)
                              Assert.StartsWith("command=addlogging&", champs)
-                             Assert.Contains("&freqqstatus=Trial ended&action=lecture&value=cartouche 3", champs)
+                             Assert.Contains("&freqqstatus=Trial+ended&action=lecture&value=cartouche+3", champs)
                          End Using
                      Finally
                          WebRequest.DefaultWebProxy = ancien
