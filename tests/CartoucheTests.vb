@@ -198,7 +198,7 @@ Public Class CartoucheTests
                      Charger(cart, EcrireWav(Path.Combine(Dossier(), "long.wav"), 4))
                      cart.intro_var = 1.5
                      cart.selectionner()
-                     Attendre(200)
+                     Attendre(2000, Function() Trouver(cart, "Chrono").Text = "00:04.00")
                      Assert.Equal("00:04.00", Trouver(cart, "Chrono").Text)
                      Assert.Equal("00:01.50", Trouver(cart, "lbl_intro").Text)
                      Assert.Equal(Drawing.Color.Gold, Trouver(cart, "lbl_artiste").BackColor)

@@ -37,7 +37,7 @@ Public Class MainTests
 
                      Reponse = DialogResult.Yes
                      m.Close()
-                     Attendre(200)
+                     Attendre(2000, Function() m.IsDisposed)
                      Assert.True(m.IsDisposed)
                      Assert.Equal(2345, Reglages.fade)
                      Assert.Equal("Matin", Reglages.voie_a)
