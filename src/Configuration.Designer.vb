@@ -30,7 +30,7 @@ Partial Class Configuration
         Me.btn_configure_starts = New System.Windows.Forms.Button()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.AsteriskLabel = New System.Windows.Forms.Label()
+        Me.lbl_ast = New System.Windows.Forms.Label()
         Me.lbl_soundcards = New System.Windows.Forms.Label()
         Me.lbl_lang = New System.Windows.Forms.Label()
         Me.combo_lang = New System.Windows.Forms.ComboBox()
@@ -95,7 +95,7 @@ Partial Class Configuration
         Me.GroupBox3.Controls.Add(Me.btn_configure_starts)
         Me.GroupBox3.Controls.Add(Me.Label11)
         Me.GroupBox3.Controls.Add(Me.Label1)
-        Me.GroupBox3.Controls.Add(Me.AsteriskLabel)
+        Me.GroupBox3.Controls.Add(Me.lbl_ast)
         Me.GroupBox3.Controls.Add(Me.lbl_soundcards)
         Me.GroupBox3.Controls.Add(Me.Bouton_carteson)
         Me.GroupBox3.Controls.Add(Me.lbl_lang)
@@ -131,11 +131,11 @@ Partial Class Configuration
         Me.Label1.ForeColor = System.Drawing.Color.DarkRed
         Me.Label1.Name = "Label1"
         '
-        'AsteriskLabel
+        'lbl_ast
         '
-        resources.ApplyResources(Me.AsteriskLabel, "lbl_ast")
-        Me.AsteriskLabel.ForeColor = System.Drawing.Color.DarkRed
-        Me.AsteriskLabel.Name = "lbl_ast"
+        resources.ApplyResources(Me.lbl_ast, "lbl_ast")
+        Me.lbl_ast.ForeColor = System.Drawing.Color.DarkRed
+        Me.lbl_ast.Name = "lbl_ast"
         '
         'lbl_soundcards
         '
@@ -364,7 +364,7 @@ Partial Class Configuration
     Friend WithEvents combo_lang As System.Windows.Forms.ComboBox
     Friend WithEvents lbl_titre As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents AsteriskLabel As System.Windows.Forms.Label
+    Friend WithEvents lbl_ast As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents lbl_restart As System.Windows.Forms.Label
     Friend WithEvents btn_configure_starts As System.Windows.Forms.Button
