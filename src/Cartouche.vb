@@ -41,12 +41,11 @@ Public Class Cartouche
         _mySync2 = New SYNCPROC(AddressOf Sync2)
         Dim artiste As String = ""
         Dim IsCharge As Boolean
-        Dim Mytitre As String
+        Dim commentaires As String
         Dim titre As String = ""
-        Mytitre = ""
-        Dim Genre As String = ""
-        Dim Album As String = ""
-        Dim errorLog As New ErrorLogger
+        commentaires = ""
+        Dim album As String = ""
+        Dim annee As String = ""
         Try
             'charge l'extrait 
 
@@ -60,7 +59,7 @@ Public Class Cartouche
             Dim mSyncHandle As Integer = Bass.BASS_ChannelSetSync(stream, BASSSync.BASS_SYNC_POS, Bass.BASS_ChannelSeconds2Bytes(stream, audio.CalculLongeur(stream, True) - Main.fade / 1000), _mySync2, IntPtr.Zero)
 
             'lecture des tags de l'extrait
-            audio.TagsAudio(fichier, artiste, titre, Mytitre, Genre, Album)
+            audio.TagsAudio(fichier, artiste, titre, commentaires, album, annee)
             ' Tags are used only when both artist and title are non-empty; otherwise the file name
             ' is used.
             If (artiste <> "") And (titre <> "") Then
@@ -74,25 +73,25 @@ Public Class Cartouche
                 If InStr(1, fichier, "-", CompareMethod.Binary) <> 0 Then
 
                     artiste = System.IO.Path.GetFileNameWithoutExtension(fichier)
-                    Dim mySepData() As Char = New Char(0) {}
-                    Dim intIndex As Integer
-                    Dim strReproRow As String
-                    Dim replacement As String
-                    mySepData(0) = "-"c
+                    Dim separateur() As Char = New Char(0) {}
+                    Dim longueur_titre As Integer
+                    Dim titre_fichier As String
+                    Dim artiste_fichier As String
+                    separateur(0) = "-"c
 
                     Try
                         ' Splits at the last dash: "A - B - C" gives artist "A - B" and title "C".
-                        intIndex = artiste.Length - (artiste.LastIndexOf(mySepData) + 1)
-                        replacement = artiste.Substring(0, artiste.LastIndexOf(mySepData))
-                        strReproRow = artiste.Substring(artiste.LastIndexOf(mySepData) + 1, intIndex)
+                        longueur_titre = artiste.Length - (artiste.LastIndexOf(separateur) + 1)
+                        artiste_fichier = artiste.Substring(0, artiste.LastIndexOf(separateur))
+                        titre_fichier = artiste.Substring(artiste.LastIndexOf(separateur) + 1, longueur_titre)
                     Catch
-                        replacement = System.IO.Path.GetFileNameWithoutExtension(fichier)
-                        strReproRow = ""
+                        artiste_fichier = System.IO.Path.GetFileNameWithoutExtension(fichier)
+                        titre_fichier = ""
                     End Try
-                    strReproRow = Trim(strReproRow)
-                    replacement = Trim(replacement)
-                    lbl_artiste.Text = replacement
-                    Lbl_titre.Text = strReproRow
+                    titre_fichier = Trim(titre_fichier)
+                    artiste_fichier = Trim(artiste_fichier)
+                    lbl_artiste.Text = artiste_fichier
+                    Lbl_titre.Text = titre_fichier
                     lbl_artiste.Text = lbl_artiste.Text.ToUpper
                 Else
                     lbl_artiste.Text = System.IO.Path.GetFileNameWithoutExtension(fichier)
@@ -106,7 +105,6 @@ Public Class Cartouche
             timer.Start()
             IsCharge = True
         Catch ex As Exception
-            Dim errorLogger As New ErrorLogger
             ' Any load failure returns False, leaving the labels as they were.
             IsCharge = False
         End Try
