@@ -9,22 +9,20 @@ Public Class Cartouche
     Dim boucle As Integer
     Dim enchainementauto As Integer = 0
     Dim cartnum As Integer
-    Dim channel_fx As Integer
     Dim selection As Boolean = False
     Dim vol As Single = 1
     Dim url As String = ""
     Dim intro As Double = 0
     Dim cuein As Double = 0
 
-    Private _mySync2 As SYNCPROC
+    Private _mySyncFin As SYNCPROC
 
     Dim enchainenow As Integer = 0
-    Dim RetVal As Integer = 0
 
     'fonction callbak interne
 
 
-    Private Sub Sync2(ByVal handle As Integer, ByVal channel As Integer, ByVal data As Integer, ByVal user As IntPtr)
+    Private Sub SyncFin(ByVal handle As Integer, ByVal channel As Integer, ByVal data As Integer, ByVal user As IntPtr)
         ' Runs on the BASS callback thread. It is skipped while a fade is in progress, so a manual
         ' fading stop does not chain a second time.
         If (enchainementauto = 1 And Not audio.Enfade(stream)) Then
@@ -38,7 +36,7 @@ Public Class Cartouche
     Public Function chargement(ByVal fichier As String) As Boolean
         ' The delegate is kept in a field so it stays alive while BASS holds the callback; a local
         ' delegate could be garbage collected before the sync fires.
-        _mySync2 = New SYNCPROC(AddressOf Sync2)
+        _mySyncFin = New SYNCPROC(AddressOf SyncFin)
         Dim artiste As String = ""
         Dim IsCharge As Boolean
         Dim commentaires As String
@@ -56,7 +54,7 @@ Public Class Cartouche
             Bass.BASS_ChannelSetPosition(stream, cuein_var)
             ' The sync fires Main.fade milliseconds before the end, converted to seconds. Example:
             ' a 180 s track with a fade of 2000 gives a sync at 178 s.
-            Dim mSyncHandle As Integer = Bass.BASS_ChannelSetSync(stream, BASSSync.BASS_SYNC_POS, Bass.BASS_ChannelSeconds2Bytes(stream, audio.CalculLongeur(stream, True) - Main.fade / 1000), _mySync2, IntPtr.Zero)
+            Bass.BASS_ChannelSetSync(stream, BASSSync.BASS_SYNC_POS, Bass.BASS_ChannelSeconds2Bytes(stream, audio.CalculLongeur(stream, True) - Main.fade / 1000), _mySyncFin, IntPtr.Zero)
 
             'lecture des tags de l'extrait
             audio.TagsAudio(fichier, artiste, titre, commentaires, album, annee)
@@ -278,18 +276,18 @@ Public Class Cartouche
         myControl = Player.Controls("Cartouche" & CStr(cartnum + 1))
         Select Case cartnum
             Case 4
-                myControl = Player.Controls("Cartouche" & CStr(1))
+                myControl = Player.Controls("Cartouche1")
         End Select
         Select Case cartnum
             Case 8
-                myControl = Player.Controls("Cartouche" & CStr(5))
+                myControl = Player.Controls("Cartouche5")
         End Select
         Select Case cartnum
             Case 12
-                myControl = Player.Controls("Cartouche" & CStr(9))
+                myControl = Player.Controls("Cartouche9")
         End Select
         If cartnum = 16 Then
-            myControl = Player.Controls("Cartouche" & CStr(13))
+            myControl = Player.Controls("Cartouche13")
         End If
 
         ' If no control has that name, myControl is Nothing and this call throws.
@@ -353,7 +351,7 @@ Public Class Cartouche
         Dim fillcoeff As Double
         ' The division is floating-point, so a zero length yields NaN or infinity rather than an
         ' exception. Example: 9 000 000 of 10 000 000 bytes gives 90, which turns the bar red.
-        fillcoeff = CDbl(timepassed / totaltime * 100)
+        fillcoeff = timepassed / totaltime * 100
         Select Case fillcoeff
 
             Case Is >= 90
@@ -489,7 +487,6 @@ Public Class Cartouche
     Private Sub ProgressBar_MouseClick1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar.MouseClick
         'positionne l'extrait via la souris
 
-        Dim icurPos As New Point(e.X, e.Y)
         Dim Longueur As Double
 
         Longueur = audio.CalculLongeur(stream, 0)
@@ -497,7 +494,7 @@ Public Class Cartouche
         Dim pos As Double
         ' The click fraction of the width is scaled to the length in bytes. Example: a click at x
         ' 50 on a 200 px bar over 4 000 000 bytes seeks to 1 000 000 bytes.
-        pos = icurPos.X / ProgressBar.Width * Longueur
+        pos = e.X / ProgressBar.Width * Longueur
         audio.Positionne(stream, Bass.BASS_ChannelBytes2Seconds(stream, CLng(pos)))
         
     End Sub
