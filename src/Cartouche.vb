@@ -124,10 +124,10 @@ Public Class Cartouche
         definirvolume()
         ' A paused stream resumes where it stopped; otherwise it restarts from cuein_var.
         If audio.Enpause(stream) Then
-            audio.Play(stream, 0, 0)
+            audio.Play(stream, False, 0)
 
         Else
-            audio.Play(stream, 1, cuein_var)
+            audio.Play(stream, True, cuein_var)
 
         End If
 
@@ -209,10 +209,10 @@ Public Class Cartouche
                 enchainer()
             End If
             If fade Then
-                audio.StopperouFade(stream, Main.fade, 0)
+                audio.StopperouFade(stream, Main.fade, False)
             Else
 
-                audio.StopperouFade(stream, Main.fade, 1)
+                audio.StopperouFade(stream, Main.fade, True)
             End If
 
         End If
@@ -253,7 +253,7 @@ Public Class Cartouche
         audio.LibérerChannel(stream)
         Lbl_titre.Text = ""
         lbl_artiste.Text = ""
-        audio.Mettreenboucle(stream, 0)
+        audio.Mettreenboucle(stream, False)
         btn_loop.BackgroundImage = My.Resources.forme_loop_off
         boucle = 0
         btn_fleche.BackgroundImage = My.Resources.bouton_fleche_off
@@ -309,7 +309,7 @@ Public Class Cartouche
         If enchainenow = 1 Then
 
             enchainer()
-            audio.StopperouFade(stream, Main.fade, 0)
+            audio.StopperouFade(stream, Main.fade, False)
             enchainenow = 0
         End If
         If audio.Enlecture(stream) Or audio.Enpause(stream) Then
@@ -410,11 +410,11 @@ Public Class Cartouche
     Sub mettreenboucle()
         Select Case boucle
             Case 0
-                audio.Mettreenboucle(stream, 1)
+                audio.Mettreenboucle(stream, True)
                 btn_loop.BackgroundImage = My.Resources.forme_loop
                 boucle = 1
             Case Else
-                audio.Mettreenboucle(stream, 0)
+                audio.Mettreenboucle(stream, False)
                 btn_loop.BackgroundImage = My.Resources.forme_loop_off
                 boucle = 0
         End Select
@@ -489,7 +489,7 @@ Public Class Cartouche
 
         Dim Longueur As Double
 
-        Longueur = audio.CalculLongeur(stream, 0)
+        Longueur = audio.CalculLongeur(stream, False)
 
         Dim pos As Double
         ' The click fraction of the width is scaled to the length in bytes. Example: a click at x
