@@ -194,8 +194,7 @@ Public Property Disposition() As EDisposition
         ' zero-height rectangle.
         If rect.Width > 0 AndAlso rect.Height > 0 Then
             Select Case mMode
-                ' Case 0 is EMode.Normal; any other mode draws the gradient.
-                Case 0 ' Normal 
+                Case EMode.Normal
                     Using pinceau As New SolidBrush(mFillColor)
                         gr.FillRectangle(pinceau, rect)
                     End Using
