@@ -31,8 +31,7 @@ Public Class Bass_Audio
         Return success
     End Function
     Public Sub ChargementPlugin(ByVal plugin As String)
-        Dim plugin_bass_res As Integer
-        plugin_bass_res = Bass.BASS_PluginLoad(plugin)
+        Bass.BASS_PluginLoad(plugin)
     End Sub
     Public Sub Enregistrement_Bass(ByVal name As String, ByVal code As String)
         BassNet.Registration(name, code)
@@ -174,8 +173,7 @@ Public Class Bass_Audio
     End Function
 #Region "Autres"
     Public Sub Positionne(ByVal channel As Integer, ByVal position As Double)
-        Dim ok As Boolean
-        ok = Bass.BASS_ChannelSetPosition(channel, position)
+        Bass.BASS_ChannelSetPosition(channel, position)
     End Sub
     Public Sub TagsAudio(ByVal fichier As String, ByRef artiste As String, ByRef titre As String, ByRef commentaires As String, ByRef album As String, ByRef annee As String)
         ' A temporary stream is opened only to read tags and is freed below, so the playing

@@ -35,7 +35,7 @@ Public Class Configuration
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim process As Process = Process.Start("log.html")
+            Process.Start("log.html")
 
         Catch ex As Exception
             MsgBox(MLString.ml_string(237, "Votre systeme ne peut pas lancer le lecture d'une page HTML. Veuillez assigner une application par defaut a lecture de page .html "))
@@ -79,7 +79,7 @@ Public Class Configuration
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim process As Process = Process.Start("log.html")
+            Process.Start("log.html")
         Catch ex As Exception
             MsgBox(MLString.ml_string(238, "Votre systeme ne peut pas lancer le lecture d'une page HTML. Veuillez assigner une application par defaut a lecture de page .html "))
         End Try
@@ -100,15 +100,13 @@ Public Class Configuration
             FolderBrowserDialog
 
         ' Show the FolderBrowserDialog. 
-        Dim result As DialogResult = folderDlg.ShowDialog()
+        folderDlg.ShowDialog()
 
         ' Only an empty path is skipped. VB treats Nothing as "" in this comparison. The dialog
         ' result itself is not checked.
         If folderDlg.SelectedPath <> Nothing Then
 
-            Dim dossier = folderDlg.SelectedPath
-
-            Main.dossierdefaut = dossier
+            Main.dossierdefaut = folderDlg.SelectedPath
             txt_dossierdefaut.Text = Main.dossierdefaut
 
         End If
@@ -123,7 +121,7 @@ Public Class Configuration
         ' This opens logs.html under AppDataFolder, while Button4 opens log.html relative to the
         ' working directory.
         Try
-            Dim p As System.Diagnostics.Process = System.Diagnostics.Process.Start(Main.AppDataFolder + "\" + "logs.html")
+            Process.Start(Main.AppDataFolder + "\" + "logs.html")
         Catch ex As Exception
             MsgBox(MLString.ml_string(236, "Votre systeme ne peut pas lancer le lecture d'une page HTML. Veuillez assigner une application par defaut a lecture de page .html "))
         End Try

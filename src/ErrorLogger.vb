@@ -11,7 +11,7 @@ Public Class ErrorLogger
 
             ' The folder is created on demand, since opening the file below needs it.
             If Not (IO.Directory.Exists(Main.AppDataFolder & "\errorlog")) Then
-                Dim di As DirectoryInfo = Directory.CreateDirectory(Main.AppDataFolder & "\errorlog")
+                Directory.CreateDirectory(Main.AppDataFolder & "\errorlog")
             End If
 
             ' This first open only ensures the file exists; nothing is written in this pass.

@@ -86,14 +86,14 @@ Public Class Main
         For i = 1 To 4
             ' The player panels are looked up by prefix plus index 1 to 16, four per channel A to
             ' D. A missing control leaves panel as Nothing, and that panel is skipped.
-            Dim panel As Cartouche = Nothing: panel = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
+            Dim panel As Cartouche = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
             If panel Is Nothing Then Continue For
             panel.DéfinirCarteSon(cartesonA)
             panel.volume = vol_A
             panel.definirvolume()
         Next
         For i = 5 To 8
-            Dim panel As Cartouche = Nothing: panel = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
+            Dim panel As Cartouche = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
             If panel Is Nothing Then Continue For
             panel.DéfinirCarteSon(cartesonB)
             panel.volume = vol_B
@@ -101,7 +101,7 @@ Public Class Main
 
         Next
         For i = 9 To 12
-            Dim panel As Cartouche = Nothing: panel = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
+            Dim panel As Cartouche = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
             If panel Is Nothing Then Continue For
             panel.DéfinirCarteSon(cartesonC)
             panel.volume = vol_C
@@ -109,7 +109,7 @@ Public Class Main
 
         Next
         For i = 13 To 16
-            Dim panel As Cartouche = Nothing: panel = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
+            Dim panel As Cartouche = Player.Controls.Item(StringDecryptor.ReadString(427) & i)
             If panel Is Nothing Then Continue For
             panel.DéfinirCarteSon(cartesonD)
             panel.volume = vol_D
@@ -120,7 +120,7 @@ Public Class Main
 
     Private Sub Verification_dossier_par_defaut()
         If Not IO.Directory.Exists(dossierdefaut) Then
-            Dim done = MsgBox(ml_string(205, StringDecryptor.ReadString(1568)) & StringDecryptor.ReadString(1070) & ml_string(206, StringDecryptor.ReadString(1665)) & dossierdefaut & StringDecryptor.ReadString(1070) & ml_string(207, StringDecryptor.ReadString(1704)))
+            MsgBox(ml_string(205, StringDecryptor.ReadString(1568)) & StringDecryptor.ReadString(1070) & ml_string(206, StringDecryptor.ReadString(1665)) & dossierdefaut & StringDecryptor.ReadString(1070) & ml_string(207, StringDecryptor.ReadString(1704)))
             ' The user is told about the missing folder first, and then the default falls back to
             ' My Music.
             dossierdefaut = Environment.GetFolderPath(Environment.SpecialFolder.MyMusic)
@@ -130,7 +130,7 @@ Public Class Main
     Private Sub Audio_BassInit()
         Dim done As Boolean = audio.InitBass
         If done = False Then
-            Dim reponse = MsgBox(ml_string(266, StringDecryptor.ReadString(9346)))
+            MsgBox(ml_string(266, StringDecryptor.ReadString(9346)))
         End If
     End Sub
 

@@ -10,10 +10,10 @@ Public Class StartsUsb
         Dim directinput As New SlimDX.DirectInput.DirectInput
 
         For Each di As SlimDX.DirectInput.DeviceInstance In directinput.GetDevices(SlimDX.DirectInput.DeviceClass.All, SlimDX.DirectInput.DeviceEnumerationFlags.AttachedOnly)
-            Dim addItem As Integer = Me.deviceslist.Items.Add(di.InstanceName)
+            Me.deviceslist.Items.Add(di.InstanceName)
             ' Both lists are filled in one loop, so index i names the same device in each. Loading
             ' and saving map selections across the lists by index and depend on this pairing.
-            Dim addItem2 As Integer = Me.deviceslistgui.Items.Add(di.InstanceGuid)
+            Me.deviceslistgui.Items.Add(di.InstanceGuid)
         Next
 
     End Sub
