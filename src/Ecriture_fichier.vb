@@ -6,14 +6,14 @@ Public Class Ecriture_fichier
         If File.Exists(Main.AppDataFolder & "\" & fichier) Then
             File.Delete(Main.AppDataFolder & "\" & fichier)
         End If
-        Dim retour As StreamWriter
-        Dim fichierasupprimer As FileStream
-        Dim Liste As String = Main.AppDataFolder & "\" & fichier
-        fichierasupprimer = New FileStream(Liste, FileMode.OpenOrCreate, FileAccess.Write)
-        retour = New StreamWriter(fichierasupprimer)
-        retour.WriteLine(contenu)
-        retour.Flush()
-        retour.Close()
-        fichierasupprimer.Close()
+        Dim ecrivain As StreamWriter
+        Dim flux As FileStream
+        Dim chemin As String = Main.AppDataFolder & "\" & fichier
+        flux = New FileStream(chemin, FileMode.OpenOrCreate, FileAccess.Write)
+        ecrivain = New StreamWriter(flux)
+        ecrivain.WriteLine(contenu)
+        ecrivain.Flush()
+        ecrivain.Close()
+        flux.Close()
     End Sub
 End Class
