@@ -8,13 +8,7 @@ Public Class API
         Dim Loginname As String = My.User.Name
         Dim Version As String = Main.freqqversion
         Dim Maintenant As String
-        Dim maDate As Date
-        Dim resolutionheight As String
-        Dim resolutionwidth As String
-        maDate = Date.Now
-        Maintenant = maDate.ToString()
-        resolutionheight = My.Computer.Screen.Bounds.Height.ToString
-        resolutionwidth = My.Computer.Screen.Bounds.Width.ToString
+        Maintenant = Date.Now.ToString()
         Dim freqqstatus As String
         ' The first true flag wins: Activated outranks On Trial, which outranks Trial ended.
         If Main.isActivated = True Then
@@ -56,7 +50,7 @@ Public Class API
 
             Dim responseStream As Stream = response.GetResponseStream()
             Dim reader As StreamReader = New StreamReader(responseStream, Encoding.ASCII)
-            Dim serverText As String = reader.ReadToEnd()
+            reader.ReadToEnd()
             response.Close()
         Catch ex As Exception
             ' Any network or server failure ends here, so the caller never learns whether the
