@@ -3,9 +3,6 @@ Imports SlimDX.DirectInput
 
 Public Class StartsUsb
 
-    Dim joystick As Joystick
-    Dim state As JoystickState = New JoystickState()
-
     Private Sub SearchDevices()
         Dim directinput As New SlimDX.DirectInput.DirectInput
 
