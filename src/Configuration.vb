@@ -52,7 +52,7 @@ Public Class Configuration
 
         If Char.IsDigit(e.KeyChar) = False And _
             Char.IsControl(e.KeyChar) = False And _
-            CStr(e.KeyChar) <> autorise Then
+            e.KeyChar <> autorise Then
 
             e.Handled = True
         Else
