@@ -7,13 +7,10 @@ Imports EmbeddedAssets
 Public Class Main
 
     Dim audio As New Bass_Audio
-    Dim api As New API
-    Dim skip_closing_confirmation As Boolean = False
     Public isActivated As Boolean
     Public isTrial As Boolean = False
     Public isExpired As Boolean = False
     Public isUSB As Boolean = False
-    Dim StartTime As DateTime = DateTime.Now
     Dim log As New ErrorLogger
 
     'Var de config
